@@ -1,0 +1,31 @@
+Public Class Body
+    Inherits System.Web.UI.Page
+
+#Region " Web Form Designer Generated Code "
+
+    'This call is required by the Web Form Designer.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+
+    End Sub
+
+    Private Sub Page_Init(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Init
+        'CODEGEN: This method call is required by the Web Form Designer
+        'Do not modify it using the code editor.
+        InitializeComponent()
+    End Sub
+
+#End Region
+
+    Private Sub Page_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    ''' <summary>
+    ''' The relative path resolves against this page's folder, and Redirect ends the response before
+    ''' anything else runs.
+    ''' </summary>
+    Private Sub butNextPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butNextPage.Click
+        Response.Redirect("body.htm")
+    End Sub
+
+End Class
