@@ -7,6 +7,10 @@ Public Class [Global]
 
 #Region " Component Designer Generated Code "
 
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+
+    End Sub
+
     ''' <summary>
     ''' ASP.NET can create several instances of this class to serve requests, so fields here are not
     ''' shared state.
