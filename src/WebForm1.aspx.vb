@@ -23,7 +23,7 @@ Public Class WebForm1
     ''' <summary>
     ''' With no Handles clause, this runs only if the markup wires it to a control's click event.
     ''' </summary>
-    Private Sub butChangeFrame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub butChangeFrame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The redirect makes the browser issue a GET, so body.aspx loads fresh, not as a postback.
         Response.Redirect("body.aspx")
     End Sub
